@@ -1,6 +1,3 @@
-Imports System.IO
-Imports SolteTec._0
-
 ''' <summary>
 ''' Each job through Form2 as the program builds it: menu items are clicked with PerformClick,
 ''' and the file dialogs are answered as a user pressing their Open or Save button.
