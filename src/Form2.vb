@@ -58,10 +58,11 @@ Public Class Form2
     End Sub
 
     Private Sub ImportMusic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportMusic.Click
-        OpenFileDialog2.ShowDialog()
         ' The player is hidden, so Play, Pause and Stop always act on whatever address was set
-        ' here last.
-        mp.URL = OpenFileDialog2.FileName
+        ' here last; a cancelled dialog leaves it as it was.
+        If OpenFileDialog2.ShowDialog() = DialogResult.OK Then
+            mp.URL = OpenFileDialog2.FileName
+        End If
     End Sub
 
     Private Sub Play__Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Play_.Click

@@ -17,14 +17,14 @@ Public Class Form2Tests
         form.Dispose()
     End Sub
 
-    ' Presses the accept button of the next modal dialog, whose file name the test has set.
-    Private Sub AcceptNextDialog()
+    ' Presses the accept (or cancel) button of the next modal dialog, whose file name the test has set.
+    Private Sub AnswerNextDialog(Optional ByVal accept As Boolean = True)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms
                                    If f.Modal Then
                                        t.Stop()
-                                       f.AcceptButton.PerformClick()
+                                       Call If(accept, f.AcceptButton, f.CancelButton).PerformClick()
                                        Return
                                    End If
                                Next
@@ -105,11 +105,11 @@ Public Class Form2Tests
         Dim target As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
         File.WriteAllText(source, "first line" & vbLf & "second line" & vbLf)
         form.OpenFileDialog1.FileName = source
-        AcceptNextDialog()
+        AnswerNextDialog()
         form.ImportText.PerformClick()
         Assert.AreEqual("first line" & vbLf & "second line" & vbLf, form.TextBox2.Text)
         form.SaveFileDialog1.FileName = target
-        AcceptNextDialog()
+        AnswerNextDialog()
         form.SaveText.PerformClick()
         Assert.AreEqual(File.ReadAllLines(source), File.ReadAllLines(target))
     End Sub
@@ -117,7 +117,11 @@ Public Class Form2Tests
     <Test()> Public Sub ImportMusicSetsPlayerUrlThatPlayPauseAndStopActOn()
         Dim music As String = Path.GetTempFileName()
         form.OpenFileDialog2.FileName = music
-        AcceptNextDialog()
+        AnswerNextDialog()
+        form.ImportMusic.PerformClick()
+        Assert.AreEqual(music, form.mp.URL)
+        form.OpenFileDialog2.FileName = music & ".other"
+        AnswerNextDialog(False)
         form.ImportMusic.PerformClick()
         Assert.AreEqual(music, form.mp.URL)
         form.Play_.PerformClick()
