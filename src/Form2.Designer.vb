@@ -25,16 +25,16 @@ Partial Class Form2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.HToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.URLToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextBox1 = New System.Windows.Forms.ToolStripTextBox()
         Me.mp = New AxWMPLib.AxWindowsMediaPlayer()
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.OpenFileDialog2 = New System.Windows.Forms.OpenFileDialog()
         Me.BackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.HToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ForwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RefreshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UserLicenceDeatailsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MediaPlayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VALLELOR_MP = New System.Windows.Forms.ToolStripMenuItem()
@@ -73,7 +73,7 @@ Partial Class Form2
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.HToolStripMenuItem, Me.HToolStripMenuItem1, Me.TextBox1, Me.HToolStripMenuItem3, Me.HToolStripMenuItem4, Me.HomeToolStripMenuItem, Me.MediaPlayerToolStripMenuItem, Me.UsefulLinksToolStripMenuItem, Me.UserLicenceDeatailsToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.URLToolStripMenuItem, Me.TextBox1, Me.GoToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.HomeToolStripMenuItem, Me.MediaPlayerToolStripMenuItem, Me.UsefulLinksToolStripMenuItem, Me.UserLicenceDeatailsToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -81,11 +81,11 @@ Partial Class Form2
         Me.MenuStrip1.TabIndex = 1
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'HToolStripMenuItem1
+        'URLToolStripMenuItem
         '
-        Me.HToolStripMenuItem1.Name = "HToolStripMenuItem1"
-        Me.HToolStripMenuItem1.Size = New System.Drawing.Size(46, 21)
-        Me.HToolStripMenuItem1.Text = "URL:-"
+        Me.URLToolStripMenuItem.Name = "URLToolStripMenuItem"
+        Me.URLToolStripMenuItem.Size = New System.Drawing.Size(46, 21)
+        Me.URLToolStripMenuItem.Text = "URL:-"
         '
         'TextBox1
         '
@@ -120,23 +120,23 @@ Partial Class Form2
         Me.BackToolStripMenuItem.Name = "BackToolStripMenuItem"
         Me.BackToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
         '
-        'HToolStripMenuItem
+        'ForwardToolStripMenuItem
         '
-        Me.HToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources._1288121578_Next
-        Me.HToolStripMenuItem.Name = "HToolStripMenuItem"
-        Me.HToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
+        Me.ForwardToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources._1288121578_Next
+        Me.ForwardToolStripMenuItem.Name = "ForwardToolStripMenuItem"
+        Me.ForwardToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
         '
-        'HToolStripMenuItem3
+        'GoToolStripMenuItem
         '
-        Me.HToolStripMenuItem3.Image = Global.SolteTec._0.My.Resources.Resources.Play
-        Me.HToolStripMenuItem3.Name = "HToolStripMenuItem3"
-        Me.HToolStripMenuItem3.Size = New System.Drawing.Size(28, 21)
+        Me.GoToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources.Play
+        Me.GoToolStripMenuItem.Name = "GoToolStripMenuItem"
+        Me.GoToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
         '
-        'HToolStripMenuItem4
+        'RefreshToolStripMenuItem
         '
-        Me.HToolStripMenuItem4.Image = Global.SolteTec._0.My.Resources.Resources._1288121658_Refresh
-        Me.HToolStripMenuItem4.Name = "HToolStripMenuItem4"
-        Me.HToolStripMenuItem4.Size = New System.Drawing.Size(28, 21)
+        Me.RefreshToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources._1288121658_Refresh
+        Me.RefreshToolStripMenuItem.Name = "RefreshToolStripMenuItem"
+        Me.RefreshToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
         '
         'UserLicenceDeatailsToolStripMenuItem
         '
@@ -300,10 +300,10 @@ Partial Class Form2
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents BackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents HToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ForwardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents URLToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents UserLicenceDeatailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MediaPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

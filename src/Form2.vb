@@ -11,18 +11,18 @@ Public Class Form2
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub HToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HToolStripMenuItem.Click
+    Private Sub ForwardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ForwardToolStripMenuItem.Click
         WebBrowser1.GoForward()
     End Sub
 
 
-    Private Sub HToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HToolStripMenuItem3.Click
+    Private Sub GoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoToolStripMenuItem.Click
         ' Navigates to whatever is typed. The box is then rewritten with the final address once
         ' navigation completes.
         WebBrowser1.Navigate(TextBox1.Text)
     End Sub
 
-    Private Sub HToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HToolStripMenuItem4.Click
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         WebBrowser1.Refresh()
     End Sub
 

@@ -52,29 +52,29 @@ Public Class Form2Tests
 
     <Test()> Public Sub GoShowsTypedAddressAndIgnoresEmptyOne()
         form.TextBox1.Text = "www.example.org"
-        form.HToolStripMenuItem3.PerformClick()
+        form.GoToolStripMenuItem.PerformClick()
         Assert.AreEqual("http://www.example.org/", form.TextBox1.Text)
         form.TextBox1.Text = ""
-        form.HToolStripMenuItem3.PerformClick()
+        form.GoToolStripMenuItem.PerformClick()
         Assert.AreEqual("", form.TextBox1.Text)
-        form.HToolStripMenuItem4.PerformClick()
+        form.RefreshToolStripMenuItem.PerformClick()
         Assert.AreEqual("http://www.example.org/", form.TextBox1.Text)
     End Sub
 
     <Test()> Public Sub BackAndForwardStepThroughHistory()
         form.TextBox1.Text = "www.example.org"
-        form.HToolStripMenuItem3.PerformClick()
+        form.GoToolStripMenuItem.PerformClick()
         form.BackToolStripMenuItem.PerformClick()
         Assert.AreEqual(HomePage, form.TextBox1.Text)
-        form.HToolStripMenuItem.PerformClick()
+        form.ForwardToolStripMenuItem.PerformClick()
         Assert.AreEqual("http://www.example.org/", form.TextBox1.Text)
-        form.HToolStripMenuItem.PerformClick()
+        form.ForwardToolStripMenuItem.PerformClick()
         Assert.AreEqual("http://www.example.org/", form.TextBox1.Text)
     End Sub
 
     <Test()> Public Sub RefreshRewritesTypedOverAddress()
         form.TextBox1.Text = "typed over"
-        form.HToolStripMenuItem4.PerformClick()
+        form.RefreshToolStripMenuItem.PerformClick()
         Assert.AreEqual(HomePage, form.TextBox1.Text)
     End Sub
 
