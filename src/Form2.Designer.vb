@@ -35,8 +35,8 @@ Partial Class Form2
         Me.ForwardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RefreshToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.UserLicenceDeatailsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MediaPlayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.FeaturesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VALLELOR_MP = New System.Windows.Forms.ToolStripMenuItem()
         Me.Play_ = New System.Windows.Forms.ToolStripMenuItem()
         Me.Pause_ = New System.Windows.Forms.ToolStripMenuItem()
@@ -73,7 +73,7 @@ Partial Class Form2
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.URLToolStripMenuItem, Me.TextBox1, Me.GoToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.HomeToolStripMenuItem, Me.MediaPlayerToolStripMenuItem, Me.UsefulLinksToolStripMenuItem, Me.UserLicenceDeatailsToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.URLToolStripMenuItem, Me.TextBox1, Me.GoToolStripMenuItem, Me.RefreshToolStripMenuItem, Me.HomeToolStripMenuItem, Me.FeaturesToolStripMenuItem, Me.UsefulLinksToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -138,20 +138,20 @@ Partial Class Form2
         Me.RefreshToolStripMenuItem.Name = "RefreshToolStripMenuItem"
         Me.RefreshToolStripMenuItem.Size = New System.Drawing.Size(28, 21)
         '
-        'UserLicenceDeatailsToolStripMenuItem
+        'AboutToolStripMenuItem
         '
-        Me.UserLicenceDeatailsToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources.Help
-        Me.UserLicenceDeatailsToolStripMenuItem.Name = "UserLicenceDeatailsToolStripMenuItem"
-        Me.UserLicenceDeatailsToolStripMenuItem.Size = New System.Drawing.Size(69, 21)
-        Me.UserLicenceDeatailsToolStripMenuItem.Text = "About?"
+        Me.AboutToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources.Help
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(69, 21)
+        Me.AboutToolStripMenuItem.Text = "About?"
         '
-        'MediaPlayerToolStripMenuItem
+        'FeaturesToolStripMenuItem
         '
-        Me.MediaPlayerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VALLELOR_MP, Me.Play_, Me.Pause_, Me.Stop_, Me.ImportMusic, Me.VALLELOR_TE, Me.ImportText, Me.TextBox2, Me.SaveText})
-        Me.MediaPlayerToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources.Favorites
-        Me.MediaPlayerToolStripMenuItem.Name = "MediaPlayerToolStripMenuItem"
-        Me.MediaPlayerToolStripMenuItem.Size = New System.Drawing.Size(78, 21)
-        Me.MediaPlayerToolStripMenuItem.Text = "Features"
+        Me.FeaturesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VALLELOR_MP, Me.Play_, Me.Pause_, Me.Stop_, Me.ImportMusic, Me.VALLELOR_TE, Me.ImportText, Me.TextBox2, Me.SaveText})
+        Me.FeaturesToolStripMenuItem.Image = Global.SolteTec._0.My.Resources.Resources.Favorites
+        Me.FeaturesToolStripMenuItem.Name = "FeaturesToolStripMenuItem"
+        Me.FeaturesToolStripMenuItem.Size = New System.Drawing.Size(78, 21)
+        Me.FeaturesToolStripMenuItem.Text = "Features"
         '
         'VALLELOR_MP
         '
@@ -305,8 +305,8 @@ Partial Class Form2
     Friend WithEvents GoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RefreshToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox1 As System.Windows.Forms.ToolStripTextBox
-    Friend WithEvents UserLicenceDeatailsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MediaPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FeaturesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VALLELOR_MP As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Play_ As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Pause_ As System.Windows.Forms.ToolStripMenuItem

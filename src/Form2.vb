@@ -26,7 +26,7 @@ Public Class Form2
         WebBrowser1.Refresh()
     End Sub
 
-    Private Sub UserLicenceDeatailsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserLicenceDeatailsToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         Form3.Show()
     End Sub
 
@@ -42,7 +42,7 @@ Public Class Form2
         WebBrowser1.GoHome()
     End Sub
 
-    Private Sub MediaPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MediaPlayerToolStripMenuItem.Click
+    Private Sub FeaturesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FeaturesToolStripMenuItem.Click
 
     End Sub
 

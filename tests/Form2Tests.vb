@@ -90,12 +90,12 @@ Public Class Form2Tests
     End Sub
 
     <Test()> Public Sub AboutOpensForm3AgainAfterOk()
-        form.UserLicenceDeatailsToolStripMenuItem.PerformClick()
+        form.AboutToolStripMenuItem.PerformClick()
         Dim about As Form3 = Application.OpenForms.OfType(Of Form3)().Single()
         StringAssert.Contains("Web-Surfer", about.LabelProductName.Text)
         about.OKButton.PerformClick()
         Assert.IsFalse(Application.OpenForms.OfType(Of Form3)().Any())
-        form.UserLicenceDeatailsToolStripMenuItem.PerformClick()
+        form.AboutToolStripMenuItem.PerformClick()
         Assert.IsTrue(Application.OpenForms.OfType(Of Form3)().Single().Visible)
         Application.OpenForms.OfType(Of Form3)().Single().Close()
     End Sub
