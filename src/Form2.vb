@@ -86,9 +86,9 @@ Public Class Form2
 
     Private Sub SaveFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog1.FileOk
         ' Creates the file, or overwrites it, and writes UTF-8 text by default.
-        Dim objReader As New StreamWriter(SaveFileDialog1.FileName)
-        objReader.Write(TextBox2.Text)
-        objReader.Close()
+        Dim objWriter As New StreamWriter(SaveFileDialog1.FileName)
+        objWriter.Write(TextBox2.Text)
+        objWriter.Close()
     End Sub
 
     Private Sub MenuStrip1_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles MenuStrip1.ItemClicked
